@@ -45,3 +45,16 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        Friend ReadOnly Property Settings() As Global.VBNET_DocumentoWord.My.MySettings
+            Get
+                Return Global.VBNET_DocumentoWord.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
