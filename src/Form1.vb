@@ -71,13 +71,13 @@ Public Class Form1
 
         For Each linha As String In linhas
 
-            ' Only empty elements get a break.
+            ' Each element ends its own paragraph, so an empty one leaves a blank line.
             If String.IsNullOrEmpty(linha) Then
 
                 wdApp.Selection.TypeText(vbCrLf)
 
             Else
-                wdApp.Selection.TypeText(linha)
+                wdApp.Selection.TypeText(linha & vbCrLf)
 
             End If
 

@@ -57,7 +57,7 @@ Public Class ProgramaTests
         Try
             Executa(Sub(janela)
                         janela.Controls("txtTitulo").Text = "Relatório"
-                        janela.Controls("txtTexto").Text = "Primeira linha" & vbCrLf & vbCrLf & "Segunda linha"
+                        janela.Controls("txtTexto").Text = "Primeira linha" & vbCrLf & "Segunda linha" & vbCrLf & vbCrLf & "Terceira linha"
                         CType(janela.Controls("BtnGerar"), Button).PerformClick()
                         janela.Close()
                     End Sub)
@@ -69,6 +69,7 @@ Public Class ProgramaTests
                       "[wdAlignParagraphCenter 14 Bold wdUnderlineThick] Relatório",
                       "[wdAlignParagraphRight 12 wdUnderlineNone] " & Now.ToShortDateString(),
                       "[wdAlignParagraphJustify 12 wdUnderlineNone] Primeira linha",
-                      "[wdAlignParagraphJustify 12 wdUnderlineNone] Segunda linha"}, linhas)
+                      "[wdAlignParagraphJustify 12 wdUnderlineNone] Segunda linha",
+                      "[wdAlignParagraphJustify 12 wdUnderlineNone] Terceira linha"}, linhas)
     End Sub
 End Class
