@@ -16,8 +16,6 @@ Public Class Form1
 
     Private Sub GeraDocumentoWord()
 
-        Dim mTitulo As String = txtTitulo.Text
-
         ' Every click starts a new Word instance, which this tool never saves or closes.
         Dim wdApp As Word.Application
         Dim wdDoc As Word.Document
@@ -46,7 +44,7 @@ Public Class Form1
 
         ' Centraliza o texto
         wdApp.Selection.ParagraphFormat.Alignment = Word.WdParagraphAlignment.wdAlignParagraphCenter
-        wdApp.Selection.TypeText(mTitulo)
+        wdApp.Selection.TypeText(txtTitulo.Text)
 
         wdApp.Selection.TypeText(vbCrLf)   ' Insere uma linha em branco
         wdApp.Selection.TypeText(vbCrLf)
@@ -58,7 +56,7 @@ Public Class Form1
         wdApp.Selection.ParagraphFormat.Alignment = Word.WdParagraphAlignment.wdAlignParagraphRight
         ' The breaks after the date begin paragraphs that stay right-aligned until the alignment
         ' is changed below.
-        wdApp.Selection.TypeText("" & Now.ToShortDateString() & vbCrLf & vbCrLf)
+        wdApp.Selection.TypeText(Now.ToShortDateString() & vbCrLf & vbCrLf)
 
         ' Formatação do texto
         wdApp.Selection.Font.Size = 12

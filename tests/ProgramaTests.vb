@@ -18,15 +18,15 @@ Public Class ProgramaTests
 
     <Fact>
     Public Sub AbreAJanelaComOTituloEOTextoPadrao()
-        Dim titulo As String = Nothing, mTitulo As String = Nothing, texto As String = Nothing
+        Dim titulo As String = Nothing, textoDoTitulo As String = Nothing, texto As String = Nothing
         Executa(Sub(janela)
                     titulo = janela.Text
-                    mTitulo = janela.Controls("txtTitulo").Text
+                    textoDoTitulo = janela.Controls("txtTitulo").Text
                     texto = janela.Controls("txtTexto").Text
                     janela.Close()
                 End Sub)
         Assert.Equal("Gerando Documentos no Word", titulo)
-        Assert.Equal("Exemplo de documento gerado pelo Visual Studio", mTitulo)
+        Assert.Equal("Exemplo de documento gerado pelo Visual Studio", textoDoTitulo)
         Assert.StartsWith("Este documento foi gerado", texto)
     End Sub
 
