@@ -28,7 +28,7 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txtTexto = New System.Windows.Forms.TextBox()
         Me.BtnGerar = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.BtnSair = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -78,15 +78,15 @@ Partial Class Form1
         Me.BtnGerar.Text = "Gerar Documento Word"
         Me.BtnGerar.UseVisualStyleBackColor = True
         '
-        'Button1
+        'BtnSair
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(321, 330)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(104, 32)
-        Me.Button1.TabIndex = 5
-        Me.Button1.Text = "Sair"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.BtnSair.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnSair.Location = New System.Drawing.Point(321, 330)
+        Me.BtnSair.Name = "BtnSair"
+        Me.BtnSair.Size = New System.Drawing.Size(104, 32)
+        Me.BtnSair.TabIndex = 5
+        Me.BtnSair.Text = "Sair"
+        Me.BtnSair.UseVisualStyleBackColor = True
         '
         'Form1
         '
@@ -94,7 +94,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(461, 374)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.BtnSair)
         Me.Controls.Add(Me.BtnGerar)
         Me.Controls.Add(Me.txtTexto)
         Me.Controls.Add(Me.Label2)
@@ -112,6 +112,6 @@ Partial Class Form1
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtTexto As System.Windows.Forms.TextBox
     Friend WithEvents BtnGerar As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents BtnSair As System.Windows.Forms.Button
 
 End Class

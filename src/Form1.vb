@@ -83,7 +83,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub BtnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSair.Click
         ' Close ends only this form; Word stays open.
         MessageBox.Show("Atenção ! Salve o documento Word e encerra o programa.", "Encerrar", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Close()

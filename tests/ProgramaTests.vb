@@ -41,7 +41,7 @@ Public Class ProgramaTests
                                     End Sub
         Executa(Sub(janela)
                     fechaAviso.Start()
-                    CType(janela.Controls("Button1"), Button).PerformClick()
+                    CType(janela.Controls("BtnSair"), Button).PerformClick()
                     fechada = janela.IsDisposed
                     If Not fechada Then janela.Close()
                 End Sub)
