@@ -70,14 +70,7 @@ Public Class Form1
         For Each linha As String In linhas
 
             ' Each element ends its own paragraph, so an empty one leaves a blank line.
-            If String.IsNullOrEmpty(linha) Then
-
-                wdApp.Selection.TypeText(vbCrLf)
-
-            Else
-                wdApp.Selection.TypeText(linha & vbCrLf)
-
-            End If
+            wdApp.Selection.TypeText(linha & vbCrLf)
 
         Next
 
